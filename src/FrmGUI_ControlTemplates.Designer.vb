@@ -1,0 +1,66 @@
+Partial Class FrmGUI_ControlTemplates
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents Label7 As System.Windows.Forms.Label
+	Public WithEvents Label6 As System.Windows.Forms.Label
+	Public WithEvents Label5 As System.Windows.Forms.Label
+	Public WithEvents Frame3 As System.Windows.Forms.GroupBox
+	Public WithEvents TxtWaveGenUpdateRate As System.Windows.Forms.TextBox
+	Public WithEvents TxtWaveGenPointsperBuffer As System.Windows.Forms.TextBox
+	Public WithEvents TxtWaveGenCycle As System.Windows.Forms.TextBox
+	Public WithEvents TxtWaveGenPhase As System.Windows.Forms.TextBox
+	Public WithEvents TxtWaveGenDutyCycle As System.Windows.Forms.TextBox
+	Public WithEvents TxtWaveGenFillFactor As System.Windows.Forms.TextBox
+	Public WithEvents TxtWaveGenAmplitude As System.Windows.Forms.TextBox
+	Public WithEvents CboWaveGenWaveform As System.Windows.Forms.ComboBox
+	Public WithEvents TxtWaveGenOffset As System.Windows.Forms.TextBox
+	Friend WithEvents TrkWaveGenAmplitude As System.Windows.Forms.TrackBar
+	Public WithEvents ScrWaveGenAmplitude As System.Windows.Forms.VScrollBar
+	Public WithEvents ScrWaveGenOffset As System.Windows.Forms.VScrollBar
+	Public WithEvents LblWaveGenUpdateRate As System.Windows.Forms.Label
+	Friend WithEvents TrkWaveGenOffset As System.Windows.Forms.TrackBar
+	Public WithEvents LblWaveGenPointsperBuffer As System.Windows.Forms.Label
+	Public WithEvents LblWaveGenCycles As System.Windows.Forms.Label
+	Public WithEvents LblWaveGenPhase As System.Windows.Forms.Label
+	Public WithEvents LblWaveGenDutyCycle As System.Windows.Forms.Label
+	Public WithEvents label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents LblWaveGenFillFactor As System.Windows.Forms.Label
+	Public WithEvents LblWaveGenWaveform As System.Windows.Forms.Label
+	Public WithEvents LblWaveGenAmplitud As System.Windows.Forms.Label
+	Public WithEvents TxtVppRange As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents LblWaveGenOffset As System.Windows.Forms.Label
+	Public WithEvents FraWaveformGenerationParameters As System.Windows.Forms.GroupBox
+    Public WithEvents _TxtOutputChannel_2 As System.Windows.Forms.TextBox
+    Public WithEvents TxtOutputChannel As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents TxtInputChannel As System.Windows.Forms.TextBox
+    Public WithEvents _TxtOutputChannel_0 As System.Windows.Forms.TextBox
+    Public WithEvents _CboChannelNumber_0 As System.Windows.Forms.ComboBox
+	Public WithEvents CboSingleGain As System.Windows.Forms.ComboBox
+	Public WithEvents TxtDisplaySamplesPerChannel As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents CboDiffGain As System.Windows.Forms.ComboBox
+	Public WithEvents CboInputType As System.Windows.Forms.ComboBox
+    Public WithEvents ChkErrorOutStatus As System.Windows.Forms.CheckBox
+    Public WithEvents TxtADCResolution As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents TxtErrorOutCode As System.Windows.Forms.TextBox
+	Public WithEvents TxtErrorOutSource As System.Windows.Forms.TextBox
+	Public WithEvents lblErrorOutCode As System.Windows.Forms.Label
+	Public WithEvents TrigTxtLevel As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents lblErrorOutSource As System.Windows.Forms.Label
+    Public WithEvents FraErrorOut As System.Windows.Forms.GroupBox
+	Public WithEvents txtErrorInSource As System.Windows.Forms.TextBox
+	Public WithEvents TxtErrorInCode As System.Windows.Forms.TextBox
+	Public WithEvents TrigTxtHysteresis As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents ChkErrorInStatus As System.Windows.Forms.CheckBox
+	Public WithEvents lblErrorInSource As System.Windows.Forms.Label
+	Public WithEvents lblErrorInCode As System.Windows.Forms.Label
+    Public WithEvents TrigCboSlope As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+	Public WithEvents FraErrorIn As System.Windows.Forms.GroupBox
+	Public WithEvents Combo3 As System.Windows.Forms.ComboBox
+	Public WithEvents Combo2 As System.Windows.Forms.ComboBox
+	Public WithEvents PictGraph As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
+	Public WithEvents Combo1 As System.Windows.Forms.ComboBox
+	Public WithEvents _label1_32 As System.Windows.Forms.Label
+    Public WithEvents _label1_31 As System.Windows.Forms.Label
+    Public WithEvents _label1_30 As System.Windows.Forms.Label
+#End Region 
+End Class
