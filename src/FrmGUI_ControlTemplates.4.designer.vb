@@ -193,6 +193,9 @@ Partial Class FrmGUI_ControlTemplates
 		CType(Me.label1, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.TrkWaveGenOffset, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.TrkWaveGenAmplitude, System.ComponentModel.ISupportInitialize).BeginInit()
+		Me.TrkWaveGenOffset.Maximum = 100
+		Me.TrkWaveGenOffset.Minimum = -100
+		Me.TrkWaveGenAmplitude.Maximum = 100
 		Me.SuspendLayout()
 		'
 		'CboBoard
@@ -1976,8 +1979,6 @@ Partial Class FrmGUI_ControlTemplates
 		'TrkWaveGenOffset
 		'
 		Me.TrkWaveGenOffset.Location = New System.Drawing.Point(208, 16)
-		Me.TrkWaveGenOffset.Maximum = 100
-		Me.TrkWaveGenOffset.Minimum = -100
 		Me.TrkWaveGenOffset.Name = "TrkWaveGenOffset"
 		Me.TrkWaveGenOffset.Orientation = System.Windows.Forms.Orientation.Vertical
 		Me.TrkWaveGenOffset.Size = New System.Drawing.Size(42, 128)
@@ -1986,7 +1987,6 @@ Partial Class FrmGUI_ControlTemplates
 		'TrkWaveGenAmplitude
 		'
 		Me.TrkWaveGenAmplitude.Location = New System.Drawing.Point(152, 16)
-		Me.TrkWaveGenAmplitude.Maximum = 100
 		Me.TrkWaveGenAmplitude.Name = "TrkWaveGenAmplitude"
 		Me.TrkWaveGenAmplitude.Orientation = System.Windows.Forms.Orientation.Vertical
 		Me.TrkWaveGenAmplitude.Size = New System.Drawing.Size(42, 128)
