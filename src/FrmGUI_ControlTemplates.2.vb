@@ -176,12 +176,18 @@ Partial Public Class FrmGUI_ControlTemplates
         End If
     End Sub
 
-    Private Sub TxtWaveGenCycles_KeyPress(ByRef KeyAscii As Short)
+    Private Sub TxtWaveGenCycles_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TxtWaveGenCycle.KeyPress
+        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+
 		If KeyAscii = 13 Then
 			lngWaveGenCycles = Val(TxtWaveGenCycle.Text)
 			Beep()
 			KeyAscii = 0
 		End If
+
+        If KeyAscii = 0 Then
+            eventArgs.Handled = True
+        End If
 	End Sub
 
     Private Sub TxtWaveGenPhase_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TxtWaveGenPhase.KeyPress
