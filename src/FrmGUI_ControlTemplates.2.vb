@@ -119,10 +119,10 @@ Partial Public Class FrmGUI_ControlTemplates
         ' Enter (13) commits the value and beeps. Clearing KeyAscii marks the key handled, so the
         ' Enter is not passed on to the text box. Other keys pass through unchanged.
         If KeyAscii = 13 Then
-            ' Only Enter pushes the text to the scroll bar, and the value must lie within its
-            ' Minimum to Maximum range. Setting Value in code does not raise Scroll, so the text
-            ' is not rewritten.
-            ScrWaveGenAmplitude.Value = Val(TxtWaveGenAmplitude.Text)
+            ' Only Enter pushes the text to the scroll bar; a value outside its Minimum to Maximum
+            ' range is held at the nearer end. Setting Value in code does not raise Scroll, so the
+            ' text is not rewritten.
+            ScrWaveGenAmplitude.Value = Math.Min(Math.Max(Val(TxtWaveGenAmplitude.Text), ScrWaveGenAmplitude.Minimum), ScrWaveGenAmplitude.Maximum)
             Beep()
             KeyAscii = 0
         End If
@@ -136,7 +136,7 @@ Partial Public Class FrmGUI_ControlTemplates
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
         If KeyAscii = 13 Then
-            ScrWaveGenOffset.Value = Val(TxtWaveGenOffset.Text)
+            ScrWaveGenOffset.Value = Math.Min(Math.Max(Val(TxtWaveGenOffset.Text), ScrWaveGenOffset.Minimum), ScrWaveGenOffset.Maximum)
             Beep()
             KeyAscii = 0
         End If
@@ -268,11 +268,11 @@ Partial Public Class FrmGUI_ControlTemplates
     ''' <summary>
     ''' Every keystroke moves the track bar. Val returns 0 for empty or non-numeric text, and the
     ''' Double is rounded to an Integer, so "12.5" becomes 12. A value outside the track bar's
-    ''' Minimum to Maximum range throws.
+    ''' Minimum to Maximum range moves it to the nearer end.
     ''' </summary>
     Private Sub TxtWaveGenAmplitude_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtWaveGenAmplitude.TextChanged
         fgAmplitudePercent = Val(TxtWaveGenAmplitude.Text)
-        TrkWaveGenAmplitude.Value = fgAmplitudePercent
+        TrkWaveGenAmplitude.Value = Math.Min(Math.Max(fgAmplitudePercent, TrkWaveGenAmplitude.Minimum), TrkWaveGenAmplitude.Maximum)
 
     End Sub
 
@@ -280,7 +280,7 @@ Partial Public Class FrmGUI_ControlTemplates
     Private Sub TxtWaveGenOffset_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtWaveGenOffset.TextChanged
 
         fgOffsetPercent = Val(TxtWaveGenOffset.Text)
-        TrkWaveGenOffset.Value = fgOffsetPercent
+        TrkWaveGenOffset.Value = Math.Min(Math.Max(fgOffsetPercent, TrkWaveGenOffset.Minimum), TrkWaveGenOffset.Maximum)
 
     End Sub
     ''' <summary>

@@ -50,6 +50,11 @@ Public Class WaveformTests
 
         Assert.True(Press(form.TxtWaveGenAmplitude, Enter))
         Assert.Equal(30, form.ScrWaveGenAmplitude.Value)
+
+        form.TxtWaveGenAmplitude.Text = "150"
+        Assert.Equal(100, Track("TrkWaveGenAmplitude").Value)
+        Assert.True(Press(form.TxtWaveGenAmplitude, Enter))
+        Assert.Equal(100, form.ScrWaveGenAmplitude.Value)
     End Sub
 
     <Fact>
@@ -64,6 +69,11 @@ Public Class WaveformTests
 
         Assert.True(Press(form.TxtWaveGenOffset, Enter))
         Assert.Equal(60, form.ScrWaveGenOffset.Value)
+
+        form.TxtWaveGenOffset.Text = "-150"
+        Assert.Equal(-100, Track("TrkWaveGenOffset").Value)
+        Assert.True(Press(form.TxtWaveGenOffset, Enter))
+        Assert.Equal(-100, form.ScrWaveGenOffset.Value)
     End Sub
 
     <Fact>
