@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports VB = Microsoft.VisualBasic
-
 Partial Public Class FrmGUI_ControlTemplates
 	Inherits System.Windows.Forms.Form
 
@@ -32,7 +30,7 @@ Partial Public Class FrmGUI_ControlTemplates
         Dim Index As Short = InputChannelCmdAdd.GetIndex(eventSender)
 
 		'Add the text in the channel text to the list
-        InputChannelListChannels.Item(Index).Items.Add((InputChannelTxtChannel(Index).Text))
+        InputChannelListChannels.Item(Index).Items.Add(InputChannelTxtChannel(Index).Text)
 
 	End Sub
 
@@ -56,7 +54,7 @@ Partial Public Class FrmGUI_ControlTemplates
         For x = 1 To 8
 
             'Add the text in the channel text to the list
-            InputChannelListChannels.Item(Index).Items.Add((CStr(x + MaxChannel)))
+            InputChannelListChannels.Item(Index).Items.Add(CStr(x + MaxChannel))
 
         Next
 

@@ -1,4 +1,3 @@
-Imports VB = Microsoft.VisualBasic
 Partial Public Class FrmGUI_ControlTemplates
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
