@@ -192,7 +192,7 @@ Partial Public Class FrmGUI_ControlTemplates
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
         If KeyAscii = 13 Then
-            sngWaveGenPhase = Val(TxtWaveGenPhase.Text)
+            dblWaveGenPhase = Val(TxtWaveGenPhase.Text)
             Beep()
             KeyAscii = 0
         End If
@@ -206,7 +206,7 @@ Partial Public Class FrmGUI_ControlTemplates
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
         If KeyAscii = 13 Then
-            sngWaveGenDutyCycle = Val(TxtWaveGenDutyCycle.Text)
+            dblWaveGenDutyCycle = Val(TxtWaveGenDutyCycle.Text)
             Beep()
             KeyAscii = 0
         End If

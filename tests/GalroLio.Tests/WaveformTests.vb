@@ -96,8 +96,8 @@ Public Class WaveformTests
         Dim cases = {Tuple.Create(form.TxtWaveGenUpdateRate, "lngWaveGenUpdateRate", "2500", CObj(2500)),
                      Tuple.Create(form.TxtWaveGenPointsperBuffer, "lngWaveGenPointsperBuffer", "64", CObj(64)),
                      Tuple.Create(form.TxtWaveGenCycle, "lngWaveGenCycles", "3", CObj(3)),
-                     Tuple.Create(form.TxtWaveGenPhase, "sngWaveGenPhase", "12.5", CObj(12.5)),
-                     Tuple.Create(form.TxtWaveGenDutyCycle, "sngWaveGenDutyCycle", "25 %", CObj(25.0)),
+                     Tuple.Create(form.TxtWaveGenPhase, "dblWaveGenPhase", "12.5", CObj(12.5)),
+                     Tuple.Create(form.TxtWaveGenDutyCycle, "dblWaveGenDutyCycle", "25 %", CObj(25.0)),
                      Tuple.Create(form.TxtWaveGenFillFactor, "lngWaveGenFillFactor", "4", CObj(4))}
         For Each c In cases
             c.Item1.Text = c.Item3
@@ -118,8 +118,8 @@ Public Class WaveformTests
         For Each name In {"lngWaveGenUpdateRate", "lngWaveGenPointsperBuffer", "lngWaveGenCycles", "lngWaveGenFillFactor"}
             Assert.Equal(0, Field(name))
         Next
-        Assert.Equal(0.0, Field("sngWaveGenPhase"))
-        Assert.Equal(0.0, Field("sngWaveGenDutyCycle"))
+        Assert.Equal(0.0, Field("dblWaveGenPhase"))
+        Assert.Equal(0.0, Field("dblWaveGenDutyCycle"))
         Assert.Equal(50, form.ScrWaveGenAmplitude.Value)
         Assert.Equal(0, form.ScrWaveGenOffset.Value)
     End Sub
