@@ -4,8 +4,7 @@ End Class
 
 
 ''' <summary>
-''' Holds one grid row as three Single values, about seven significant digits each. The constructor
-''' and setters store any value, including NaN and infinities, without checks.
+''' Holds one grid row as three Single values.
 ''' </summary>
 Public Class Grd3Cols
 
@@ -13,7 +12,7 @@ Public Class Grd3Cols
     Private col2x As Single
     Private col3x As Single
 
-    Sub New(ByVal col1 As Single, ByRef col2 As Single, ByVal col3 As Single)
+    Sub New(ByVal col1 As Single, ByVal col2 As Single, ByVal col3 As Single)
         col1x = col1
         col2x = col2
         col3x = col3
